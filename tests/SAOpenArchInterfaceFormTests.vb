@@ -34,7 +34,7 @@ Public Class SAOpenArchInterfaceFormTests
         DirectCast(Find(form, name), Button).PerformClick()
     End Sub
 
-    Private Shared Sub Type(form As Form, ParamArray nameThenText As String())
+    Private Shared Sub Fill(form As Form, ParamArray nameThenText As String())
         For i As Integer = 0 To nameThenText.Length - 1 Step 2
             Find(form, nameThenText(i)).Text = nameThenText(i + 1)
         Next
@@ -91,10 +91,10 @@ Public Class SAOpenArchInterfaceFormTests
     Public Sub PostedMeasurementsAreSentWithTheirNamesAndOffsets()
         Using form = Open()
             ' A box that is empty or not a number posts 0.0.
-            Type(form, "PtCollection", "C", "PtGroup", "G", "PtName", "P", "ptX", "1.5", "ptY", "2.5", "ptZ", "abc",
+            Fill(form, "PtCollection", "C", "PtGroup", "G", "PtName", "P", "ptX", "1.5", "ptY", "2.5", "ptZ", "abc",
                  "ptXu", "0.1", "ptYu", "", "ptZu", "0.3", "ptOffset", "7")
             Click(form, "PostMeasToSA")
-            Type(form, "ptX", "4")
+            Fill(form, "ptX", "4")
             Click(form, "PostMeasToSA")
             Assert.Equal("2", Find(form, "NumBufferPts").Text)
 
@@ -117,7 +117,7 @@ Public Class SAOpenArchInterfaceFormTests
     <Fact>
     Public Sub PostedCloudPointIsSentUnderItsCollectionAndName()
         Using form = Open()
-            Type(form, "CdCollection", "CC", "CdName", "Cloud", "cdX", "1", "cdY", "2", "cdZ", "3")
+            Fill(form, "CdCollection", "CC", "CdName", "Cloud", "cdX", "1", "cdY", "2", "cdZ", "3")
             Click(form, "PostCdPtToSA")
             Assert.Equal("1", Find(form, "NumBufferCldPts").Text)
 
