@@ -34,7 +34,7 @@ Public Class SAOpenArchInterfaceForm
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Logon.Click
+    Private Sub Logon_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Logon.Click
 
         ' The logon result doubles as the connected flag. A failed logon leaves Logon enabled so
         ' the user can retry.
@@ -157,7 +157,7 @@ Public Class SAOpenArchInterfaceForm
     End Sub
 
 
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
 
         Me.Close()
 
