@@ -46,12 +46,12 @@ Public Class SAOpenArchInterfaceForm
     Private Sub SendPtToSA_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SendPtToSA.Click
 
         ' variables
-        Dim ptxoffset As Double
+        Dim offset As Double
         ' The single offset box feeds both offset arguments of SendMeasurements.
-        Call GetValue(ptxoffset, ptOffset.Text)
+        Call GetValue(offset, ptOffset.Text)
 
         ' send current batch of data in traverse buffer to SA
-        AxSAOpenInst1.SendMeasurements(PtCollection.Text, PtGroup.Text, PtName.Text, ptxoffset, ptxoffset)
+        AxSAOpenInst1.SendMeasurements(PtCollection.Text, PtGroup.Text, PtName.Text, offset, offset)
         ' clear measurement buffer. 
         AxSAOpenInst1.ClearMeasurements()
 
@@ -203,8 +203,8 @@ Public Class SAOpenArchInterfaceForm
 
         'this routine creates a random set of data points, and adds it to the cloud buffer in SA
         'these aren't real data points, but they can be operated on (saved, blanked, colorized, etc)
-        Dim lll As Integer
-        lll = 0
+        Dim i As Integer
+        i = 0
 
         Dim nAdd As Integer
         nAdd = 10000            'amount of data to add
@@ -223,7 +223,7 @@ Public Class SAOpenArchInterfaceForm
         ' Scales NextDouble, which is in [0, 1), into [min, max) on each axis. With min -10 and
         ' max 10, a draw of 0.25 gives -10 + 20 * 0.25 = -5. The value 10 itself is never
         ' produced.
-        For lll = 1 To nAdd
+        For i = 1 To nAdd
             ptx = r.NextDouble()
             pty = r.NextDouble()
             ptz = r.NextDouble()
