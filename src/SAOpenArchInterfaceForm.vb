@@ -39,7 +39,6 @@ Public Class SAOpenArchInterfaceForm
         ' The logon result doubles as the connected flag. A failed logon leaves Logon enabled so
         ' the user can retry.
         SetControls(AxSAOpenInst1.PopLogonDialog())   ' connect to Survey Analyst, set appropriate controls to disabled
-        Exit Sub
 
     End Sub
 
@@ -134,7 +133,6 @@ Public Class SAOpenArchInterfaceForm
         Try : x = Convert.ToDouble(s)
         Catch ex As System.FormatException : x = 0.0
         End Try
-        Exit Sub
 
     End Sub
 
